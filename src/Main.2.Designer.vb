@@ -1,0 +1,54 @@
+Partial Class Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents x0_y9 As System.Windows.Forms.Button
+    Friend WithEvents FlowLayoutPanel1 As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents x1_y9 As System.Windows.Forms.Button
+    Friend WithEvents x2_y9 As System.Windows.Forms.Button
+    Friend WithEvents x3_y9 As System.Windows.Forms.Button
+    Friend WithEvents x4_y9 As System.Windows.Forms.Button
+    Friend WithEvents x5_y9 As System.Windows.Forms.Button
+    Friend WithEvents x6_y9 As System.Windows.Forms.Button
+    Friend WithEvents x7_y9 As System.Windows.Forms.Button
+    Friend WithEvents x8_y9 As System.Windows.Forms.Button
+    Friend WithEvents x9_y9 As System.Windows.Forms.Button
+    Friend WithEvents x0_y8 As System.Windows.Forms.Button
+    Friend WithEvents x1_y8 As System.Windows.Forms.Button
+    Friend WithEvents x2_y8 As System.Windows.Forms.Button
+    Friend WithEvents x3_y8 As System.Windows.Forms.Button
+    Friend WithEvents x4_y8 As System.Windows.Forms.Button
+    Friend WithEvents x5_y8 As System.Windows.Forms.Button
+    Friend WithEvents x6_y8 As System.Windows.Forms.Button
+    Friend WithEvents x7_y8 As System.Windows.Forms.Button
+    Friend WithEvents x8_y8 As System.Windows.Forms.Button
+    Friend WithEvents x9_y8 As System.Windows.Forms.Button
+    Friend WithEvents x0_y7 As System.Windows.Forms.Button
+    Friend WithEvents x1_y7 As System.Windows.Forms.Button
+    Friend WithEvents x2_y7 As System.Windows.Forms.Button
+    Friend WithEvents x3_y7 As System.Windows.Forms.Button
+    Friend WithEvents x4_y7 As System.Windows.Forms.Button
+    Friend WithEvents x5_y7 As System.Windows.Forms.Button
+    Friend WithEvents x6_y7 As System.Windows.Forms.Button
+    Friend WithEvents x7_y7 As System.Windows.Forms.Button
+    Friend WithEvents x8_y7 As System.Windows.Forms.Button
+    Friend WithEvents x9_y7 As System.Windows.Forms.Button
+    Friend WithEvents x0_y6 As System.Windows.Forms.Button
+    Friend WithEvents x1_y6 As System.Windows.Forms.Button
+    Friend WithEvents x2_y6 As System.Windows.Forms.Button
+    Friend WithEvents x3_y6 As System.Windows.Forms.Button
+    Friend WithEvents x4_y6 As System.Windows.Forms.Button
+    Friend WithEvents x5_y6 As System.Windows.Forms.Button
+    Friend WithEvents x6_y6 As System.Windows.Forms.Button
+    Friend WithEvents x7_y6 As System.Windows.Forms.Button
+    Friend WithEvents x8_y6 As System.Windows.Forms.Button
+    Friend WithEvents x9_y6 As System.Windows.Forms.Button
+    Friend WithEvents x0_y5 As System.Windows.Forms.Button
+    Friend WithEvents x1_y5 As System.Windows.Forms.Button
+    Friend WithEvents x2_y5 As System.Windows.Forms.Button
+    Friend WithEvents x3_y5 As System.Windows.Forms.Button
+    Friend WithEvents x4_y5 As System.Windows.Forms.Button
+    Friend WithEvents x5_y5 As System.Windows.Forms.Button
+    Friend WithEvents x6_y5 As System.Windows.Forms.Button
+    Friend WithEvents x7_y5 As System.Windows.Forms.Button
+    Friend WithEvents x8_y5 As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,54 @@
+Partial Class Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents x9_y5 As System.Windows.Forms.Button
+    Friend WithEvents x0_y4 As System.Windows.Forms.Button
+    Friend WithEvents x1_y4 As System.Windows.Forms.Button
+    Friend WithEvents x2_y4 As System.Windows.Forms.Button
+    Friend WithEvents x3_y4 As System.Windows.Forms.Button
+    Friend WithEvents x4_y4 As System.Windows.Forms.Button
+    Friend WithEvents x5_y4 As System.Windows.Forms.Button
+    Friend WithEvents x6_y4 As System.Windows.Forms.Button
+    Friend WithEvents x7_y4 As System.Windows.Forms.Button
+    Friend WithEvents x8_y4 As System.Windows.Forms.Button
+    Friend WithEvents x9_y4 As System.Windows.Forms.Button
+    Friend WithEvents x0_y3 As System.Windows.Forms.Button
+    Friend WithEvents x1_y3 As System.Windows.Forms.Button
+    Friend WithEvents x2_y3 As System.Windows.Forms.Button
+    Friend WithEvents x3_y3 As System.Windows.Forms.Button
+    Friend WithEvents x4_y3 As System.Windows.Forms.Button
+    Friend WithEvents x5_y3 As System.Windows.Forms.Button
+    Friend WithEvents x6_y3 As System.Windows.Forms.Button
+    Friend WithEvents x7_y3 As System.Windows.Forms.Button
+    Friend WithEvents x8_y3 As System.Windows.Forms.Button
+    Friend WithEvents x9_y3 As System.Windows.Forms.Button
+    Friend WithEvents x0_y2 As System.Windows.Forms.Button
+    Friend WithEvents x1_y2 As System.Windows.Forms.Button
+    Friend WithEvents x2_y2 As System.Windows.Forms.Button
+    Friend WithEvents x3_y2 As System.Windows.Forms.Button
+    Friend WithEvents x4_y2 As System.Windows.Forms.Button
+    Friend WithEvents x5_y2 As System.Windows.Forms.Button
+    Friend WithEvents x6_y2 As System.Windows.Forms.Button
+    Friend WithEvents x7_y2 As System.Windows.Forms.Button
+    Friend WithEvents x8_y2 As System.Windows.Forms.Button
+    Friend WithEvents x9_y2 As System.Windows.Forms.Button
+    Friend WithEvents x0_y1 As System.Windows.Forms.Button
+    Friend WithEvents x1_y1 As System.Windows.Forms.Button
+    Friend WithEvents x2_y1 As System.Windows.Forms.Button
+    Friend WithEvents x3_y1 As System.Windows.Forms.Button
+    Friend WithEvents x4_y1 As System.Windows.Forms.Button
+    Friend WithEvents x5_y1 As System.Windows.Forms.Button
+    Friend WithEvents x6_y1 As System.Windows.Forms.Button
+    Friend WithEvents x7_y1 As System.Windows.Forms.Button
+    Friend WithEvents x8_y1 As System.Windows.Forms.Button
+    Friend WithEvents x9_y1 As System.Windows.Forms.Button
+    Friend WithEvents x0_y0 As System.Windows.Forms.Button
+    Friend WithEvents x1_y0 As System.Windows.Forms.Button
+    Friend WithEvents x2_y0 As System.Windows.Forms.Button
+    Friend WithEvents x3_y0 As System.Windows.Forms.Button
+    Friend WithEvents x4_y0 As System.Windows.Forms.Button
+    Friend WithEvents x5_y0 As System.Windows.Forms.Button
+    Friend WithEvents x6_y0 As System.Windows.Forms.Button
+    Friend WithEvents x7_y0 As System.Windows.Forms.Button
+    Friend WithEvents x8_y0 As System.Windows.Forms.Button
+End Class
