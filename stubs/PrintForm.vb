@@ -1,0 +1,41 @@
+' Stand-in for the PrintForm component of the Visual Basic Power Packs, which no package registry
+' serves. It prints the form's client area, as it appears on the screen, to the printer of
+' PrinterSettings. Only the members that Main uses are here.
+Imports System.ComponentModel
+Imports System.Drawing.Printing
+
+Namespace Global.Microsoft.VisualBasic.PowerPacks.Printing
+
+    Public Class PrintForm
+        Inherits Component
+
+        Public Property DocumentName As String
+        Public Property Form As Form
+        Public Property PrintAction As PrintAction
+        Public Property PrinterSettings As PrinterSettings
+        Public Property PrintFileName As String
+
+        Public Sub New(ByVal container As IContainer)
+            container.Add(Me)
+        End Sub
+
+        Public Sub Print()
+            ' Lets the form repaint its changed controls and any closed dialog leave the screen.
+            Application.DoEvents()
+            Form.Refresh()
+            Dim image As New Bitmap(Form.ClientSize.Width, Form.ClientSize.Height)
+            Using g As Graphics = Graphics.FromImage(image)
+                g.CopyFromScreen(Form.PointToScreen(Point.Empty), Point.Empty, Form.ClientSize)
+            End Using
+            Using document As New PrintDocument
+                document.DocumentName = DocumentName
+                document.PrinterSettings = PrinterSettings
+                AddHandler document.PrintPage, Sub(sender As Object, e As PrintPageEventArgs) e.Graphics.DrawImage(image, e.MarginBounds.Location)
+                document.Print()
+            End Using
+            image.Dispose()
+        End Sub
+
+    End Class
+
+End Namespace
