@@ -527,5 +527,19 @@ CHECK_WORD:
         wordCheck(currentButton)
     End Sub
 
+    Private Sub card_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles x8_y9.Click, x9_y9.Click, x0_y8.Click, x1_y8.Click, x2_y8.Click, x3_y8.Click, x4_y8.Click, x5_y8.Click, x6_y8.Click, x7_y8.Click, _
+            x8_y8.Click, x9_y8.Click, x0_y7.Click, x1_y7.Click, x2_y7.Click, x3_y7.Click, x4_y7.Click, x5_y7.Click, x6_y7.Click, x7_y7.Click, _
+            x8_y7.Click, x9_y7.Click, x0_y6.Click, x1_y6.Click, x2_y6.Click, x3_y6.Click, x4_y6.Click, x5_y6.Click, x6_y6.Click, x7_y6.Click, _
+            x8_y6.Click, x9_y6.Click, x0_y5.Click, x1_y5.Click, x2_y5.Click, x3_y5.Click, x4_y5.Click, x5_y5.Click, x6_y5.Click, x7_y5.Click, _
+            x8_y5.Click, x9_y5.Click, x0_y4.Click, x1_y4.Click, x2_y4.Click, x3_y4.Click, x4_y4.Click, x5_y4.Click, x6_y4.Click, x7_y4.Click, _
+            x8_y4.Click, x9_y4.Click, x0_y3.Click, x1_y3.Click, x2_y3.Click, x3_y3.Click, x4_y3.Click, x5_y3.Click, x6_y3.Click, x7_y3.Click, _
+            x8_y3.Click, x9_y3.Click, x0_y2.Click, x1_y2.Click, x2_y2.Click, x3_y2.Click, x4_y2.Click, x5_y2.Click, x6_y2.Click, x7_y2.Click, _
+            x8_y2.Click, x9_y2.Click, x0_y1.Click, x1_y1.Click, x2_y1.Click, x3_y1.Click, x4_y1.Click, x5_y1.Click, x6_y1.Click, x7_y1.Click, _
+            x8_y1.Click, x9_y1.Click, x0_y0.Click, x1_y0.Click, x2_y0.Click, x3_y0.Click, x4_y0.Click, x5_y0.Click, x6_y0.Click, x7_y0.Click, _
+            x8_y0.Click, x9_y0.Click
+        Dim currentButton As Button = sender
+        wordCheck(currentButton)
+    End Sub
+
 
 End Class
