@@ -541,5 +541,16 @@ CHECK_WORD:
         wordCheck(currentButton)
     End Sub
 
+    ' Opens the address that the label shows in the default browser.
+    Private Sub by_Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles by_Label1.Click
+        Dim address As String = by_Label1.Text.Substring(by_Label1.Text.IndexOf("http"))
+        Try
+            Process.Start(address)
+        Catch ex As System.ComponentModel.Win32Exception
+            ' Mono on Linux opens no address itself; xdg-open hands it to the desktop's browser.
+            Process.Start("xdg-open", address)
+        End Try
+    End Sub
+
 
 End Class
