@@ -22,6 +22,12 @@ Module Board
         Return form.FlowLayoutPanel1.Controls("x" & x & "_y" & y)
     End Function
 
+    Sub ClickAll(ByVal cells As IEnumerable(Of Button))
+        For Each button In cells
+            button.PerformClick()
+        Next
+    End Sub
+
     ''' <summary>
     ''' The letters of the board, row y9 (the top) first, each row left to right.
     ''' </summary>

@@ -1,11 +1,5 @@
 Public Class FindTests
 
-    Private Shared Sub ClickAll(ByVal cells As List(Of Button))
-        For Each button In cells
-            button.PerformClick()
-        Next
-    End Sub
-
     <Fact>
     Public Sub ClickingAWordsCellsInOrderFindsIt()
         Using form = Deal("እንሰሳት")
@@ -47,7 +41,7 @@ Public Class FindTests
                 ClickAll(Find(form, word))
             Next
             Dim last = Find(form, words(9))
-            ClickAll(last.Take(last.Count - 1).ToList())
+            ClickAll(last.Take(last.Count - 1))
             Assert.Equal("እንኳን ደስ ያሎት 10 ከ 10 በማምጣጥ ይሄን ጨዋታ አጠናቀዋል::", Answer(AddressOf last.Last.PerformClick, "OK"))
             Assert.Equal("ዉጤት" & Environment.NewLine & "10/10", form.SCORE_Label1.Text)
             Assert.Equal(Color.DarkGreen, Cell(form, 0, 9).BackColor)

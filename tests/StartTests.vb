@@ -49,15 +49,19 @@ Public Class StartTests
     <Fact>
     Public Sub StartAgainAsksFirstAndCancelKeepsTheGame()
         Using form = Deal("ምግብና መጠጦች")
+            ClickAll(Find(form, form.array(0)))
+            Dim score = form.SCORE_Label1.Text
             Dim board = Letters(form)
             Dim words = form.CheckedListBox1.Items.Cast(Of String).ToList()
             Assert.Equal("እንደገና ከጀመሩ እስካሁን የሰሩት ይጠፋል!", Answer(AddressOf form.START_Button1.PerformClick, "Cancel"))
             Assert.Equal(board, Letters(form))
             Assert.Equal(words, form.CheckedListBox1.Items.Cast(Of String))
+            Assert.Equal(score, form.SCORE_Label1.Text)
 
             Answer(AddressOf form.START_Button1.PerformClick, "OK")
             Assert.NotEqual(board, Letters(form))
             Assert.Equal(10, form.CheckedListBox1.Items.Count)
+            Assert.Empty(form.CheckedListBox1.CheckedIndices)
             Assert.Equal("ዉጤት" & Environment.NewLine & "0/10", form.SCORE_Label1.Text)
         End Using
     End Sub
