@@ -23,17 +23,15 @@ Namespace Global.Microsoft.VisualBasic.PowerPacks.Printing
             ' Lets the form repaint its changed controls and any closed dialog leave the screen.
             Application.DoEvents()
             Form.Refresh()
-            Dim image As New Bitmap(Form.ClientSize.Width, Form.ClientSize.Height)
-            Using g As Graphics = Graphics.FromImage(image)
-                g.CopyFromScreen(Form.PointToScreen(Point.Empty), Point.Empty, Form.ClientSize)
-            End Using
-            Using document As New PrintDocument
+            Using image As New Bitmap(Form.ClientSize.Width, Form.ClientSize.Height), document As New PrintDocument
+                Using g As Graphics = Graphics.FromImage(image)
+                    g.CopyFromScreen(Form.PointToScreen(Point.Empty), Point.Empty, Form.ClientSize)
+                End Using
                 document.DocumentName = DocumentName
                 document.PrinterSettings = PrinterSettings
                 AddHandler document.PrintPage, Sub(sender As Object, e As PrintPageEventArgs) e.Graphics.DrawImage(image, e.MarginBounds.Location)
                 document.Print()
             End Using
-            image.Dispose()
         End Sub
 
     End Class
