@@ -377,9 +377,9 @@ CHECK_WORD:
                             ' Assumes exactly ten words in array and in the list.
                             For index As Integer = 0 To 9
                                 If wordFormated = array(index).ToString Then
-                                    CheckedListBox1.SetItemChecked(index, True)
                                     ' Rewrites the item so expert-mode blanks show the found word.
                                     CheckedListBox1.Items(index) = array(index).ToString
+                                    CheckedListBox1.SetItemChecked(index, True)
 
                                     For Each x2 As Button In FlowLayoutPanel1.Controls
                                         If TypeOf (x2) Is Button Then

@@ -30,6 +30,8 @@ Public Class FindTests
             ClickAll(Find(form, word))
             Assert.Equal(word, form.CheckedListBox1.Items(5))
             Assert.Equal("______", form.CheckedListBox1.Items(4))
+            Assert.Equal({5}, form.CheckedListBox1.CheckedIndices.Cast(Of Integer))
+            Assert.Equal("ዉጤት" & Environment.NewLine & "1/10", form.SCORE_Label1.Text)
         End Using
     End Sub
 
