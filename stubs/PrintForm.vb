@@ -20,8 +20,12 @@ Namespace Global.Microsoft.VisualBasic.PowerPacks.Printing
         End Sub
 
         Public Sub Print()
-            ' Lets the form repaint its changed controls and any closed dialog leave the screen.
-            Application.DoEvents()
+            ' The closed dialog leaves the X display and the form repaints there asynchronously, so
+            ' events are handled for about a third of a second before the form is redrawn and copied.
+            For round As Integer = 1 To 10
+                Application.DoEvents()
+                Threading.Thread.Sleep(30)
+            Next
             Form.Refresh()
             Using image As New Bitmap(Form.ClientSize.Width, Form.ClientSize.Height), document As New PrintDocument
                 Using g As Graphics = Graphics.FromImage(image)
