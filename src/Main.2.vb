@@ -7,8 +7,8 @@ Partial Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Changes the form for a blank worksheet, prints it, then puts back the saved score text, font
-    ''' and position and shows the buttons again.
+    ''' Changes the form for a blank worksheet, prints it unless the print dialog is cancelled, then
+    ''' puts back the saved score text, font and position and shows the buttons again.
     ''' </summary>
     Private Sub Button101_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintButton101.Click
         START_Button1.Visible = False
@@ -23,8 +23,7 @@ Partial Public Class Main
         y = SCORE_Label1.Location.Y
         SCORE_Label1.Location = New Point(70, 26)
         Me.PrintForm1.PrinterSettings = Me.PrintDialog1.PrinterSettings
-        Me.PrintDialog1.ShowDialog()
-        Me.PrintForm1.Print()
+        If Me.PrintDialog1.ShowDialog() = DialogResult.OK Then Me.PrintForm1.Print()
         START_Button1.Visible = True
         PrintButton101.Visible = True
         SCORE_Label1.Text = xxx
