@@ -10,11 +10,11 @@ Partial Public Class Main
     ''' Changes the form for a blank worksheet, prints it unless the print dialog is cancelled, then
     ''' puts back the saved score text, font and position and shows the buttons again.
     ''' </summary>
-    Private Sub Button101_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintButton101.Click
+    Private Sub PrintButton101_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintButton101.Click
         START_Button1.Visible = False
         PrintButton101.Visible = False
         Dim x, y As Integer
-        Dim xxx As String = SCORE_Label1.Text
+        Dim scoreText As String = SCORE_Label1.Text
         SCORE_Label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 20)
         ' The printed sheet shows the score with an empty space before /10, for filling in by
         ' hand.
@@ -26,7 +26,7 @@ Partial Public Class Main
         If Me.PrintDialog1.ShowDialog() = DialogResult.OK Then Me.PrintForm1.Print()
         START_Button1.Visible = True
         PrintButton101.Visible = True
-        SCORE_Label1.Text = xxx
+        SCORE_Label1.Text = scoreText
         SCORE_Label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 14)
         SCORE_Label1.Location = New Point(x, y)
     End Sub
@@ -37,20 +37,19 @@ Partial Public Class Main
         'declare variables
         Dim target As String
         Dim words As String
+        Dim pickedLine As Integer
         Dim totalLines As Integer
-        Dim lineNUM As Integer
-        Dim ButtonPickedTARGET As Integer
+        Dim linesRead As Integer
         Dim x As System.Windows.Forms.Button
-        Dim randATW As Integer
+        Dim letterIndex As Integer
         Dim randLine As Integer
         Dim alreadyPicked As Integer
-        Dim randvector As Integer
+        Dim direction As Integer
         Dim rand As System.Random
-        Dim get_random_vertical As Integer
+        Dim rowOrColumn As Integer
         Dim index As System.Random
-        Dim random_index_index As Integer
-        Dim yAxis_index As Integer
-        Dim yAxis_index_index As Integer
+        Dim startIndex As Integer
+        Dim position As Integer
         'validate category selection
         If category_ComboBox1.Text <> "" Then
 
@@ -98,45 +97,45 @@ Partial Public Class Main
             array.Clear()
             array3.Clear()
             'initialise variables to be used
-            lineNUM = 0
-            ButtonPickedTARGET = 0
+            totalLines = 0
+            linesRead = 0
             Dim strbuild As New Text.StringBuilder
             strbuild.Append(target)
             Dim reader As New System.IO.StringReader(strbuild.ToString)
             'count the number of lines in target file
             While reader.ReadLine() IsNot Nothing
-                lineNUM += 1
+                totalLines += 1
             End While
 REDO:
             'keep picking words 1 at a time until the list is 10
             Do While array.Count < 10
-                ButtonPickedTARGET = 0
+                linesRead = 0
                 Randomize()
                 'pick a random line from target number between 0 and totalLines
-                totalLines = Int(Rnd() * lineNUM)
+                pickedLine = Int(Rnd() * totalLines)
 
                 'check if the random line has already been picked
                 alreadyPicked = 0
                 For Each item As Integer In array3
-                    If item = totalLines Then
+                    If item = pickedLine Then
                         alreadyPicked = 1
                     End If
                 Next
 
                 'prevent the same line from being picked again by adding it to a list
-                array3.Add(totalLines)
+                array3.Add(pickedLine)
 
                 'if it has not been picked yet, add the line to the list
                 If alreadyPicked = 0 Then
-                    ' The counter rises after each read, so when it equals totalLines the next
-                    ' ReadLine returns the line with zero-based index totalLines, e.g. 3 returns
+                    ' The counter rises after each read, so when it equals pickedLine the next
+                    ' ReadLine returns the line with zero-based index pickedLine, e.g. 3 returns
                     ' the fourth line. A draw of 0 never matches, so the first line is never
                     ' chosen.
                     reader = New System.IO.StringReader(strbuild.ToString)
                     While reader.ReadLine() IsNot Nothing
-                        ButtonPickedTARGET += 1
-                        If ButtonPickedTARGET = totalLines Then
-                            'get the line whose number is totalLines and add it to the list
+                        linesRead += 1
+                        If linesRead = pickedLine Then
+                            'get the line whose number is pickedLine and add it to the list
                             array.Add(reader.ReadLine)
                             ' Jumps back to the loop test so drawing continues until ten words are
                             ' held.
@@ -194,24 +193,24 @@ NEXTATW:
                 Randomize()
                 ' 0 places the word across a row, 1 down a column. Each retry through NEXTATW
                 ' draws the direction and position again.
-                randvector = Int(Rnd() * 2)
+                direction = Int(Rnd() * 2)
 
                 'if random number equals 0 then the generated random word will be aligned HORIZONTALLY
                 'if random number equals 1 then the generated random word will be aligned VERTICALLY
 
-                If randvector = 0 Then
+                If direction = 0 Then
 
                     'generate a random number, which will be used to generate a random vertical alignment later
                     rand = New Random
                     Randomize()
                     ' Row 0 to 8 for a word placed across.
-                    get_random_vertical = Int(Rnd() * 9)
+                    rowOrColumn = Int(Rnd() * 9)
 
                     'generate a random index which will determine the starting position of the randomly generated word
                     index = rand
                     ' Start column 0 to 9 minus the length, e.g. a 4-letter word starts at 0 to 5.
                     ' A word longer than 10 characters makes Next throw.
-                    random_index_index = index.Next(0, 10 - word.Length)
+                    startIndex = index.Next(0, 10 - word.Length)
 
                     'For each BUTTON in FLOWLAYOUTPANEL1 do...()
                     For Each card As Button In FlowLayoutPanel1.Controls
@@ -219,10 +218,10 @@ NEXTATW:
                         If TypeOf (card) Is Button Then
 
                             'for each index between 0 - the number of characters in the inputted string do...
-                            For yAxis_index_index = random_index_index To random_index_index + word.Length
+                            For position = startIndex To startIndex + word.Length
 
                                 'if the button's text is not ""                                
-                                If card.Name = "x" & yAxis_index_index & "_y" & get_random_vertical And card.Text <> "" Then
+                                If card.Name = "x" & position & "_y" & rowOrColumn And card.Text <> "" Then
                                     ' Any occupied cell in the range, including the one after the
                                     ' word's end, sends the word back for a new direction and
                                     ' position.
@@ -234,19 +233,19 @@ NEXTATW:
                         End If
                     Next
 
-                    randATW = 0
+                    letterIndex = 0
                     For Each card As Button In FlowLayoutPanel1.Controls
                         If TypeOf (card) Is Button Then
 
-                            For yAxis_index = random_index_index To random_index_index + word.Length
+                            For position = startIndex To startIndex + word.Length
                                 'for each empty button in the word's row, put a letter until all the letters have been put in
-                                If card.Name = "x" & yAxis_index & "_y" & get_random_vertical And card.Text = "" Then
-                                    If randATW < word.Length Then
+                                If card.Name = "x" & position & "_y" & rowOrColumn And card.Text = "" Then
+                                    If letterIndex < word.Length Then
                                         ' Letters go into cells in the order the buttons appear in
                                         ' FlowLayoutPanel1.Controls, so the word reads correctly
                                         ' only if that order runs along the row.
-                                        card.Text = word.Substring(randATW, 1)
-                                        randATW += 1
+                                        card.Text = word.Substring(letterIndex, 1)
+                                        letterIndex += 1
                                     End If
                                 End If
                             Next
@@ -255,16 +254,16 @@ NEXTATW:
                     Next
 
 
-                ElseIf randvector = 1 Then
+                ElseIf direction = 1 Then
                     'generate a random number, which will be used to generate a random vertical alignment later
                     rand = New Random
                     Randomize()
                     ' Column 0 to 9 for a word placed down.
-                    get_random_vertical = Int(Rnd() * 10)
+                    rowOrColumn = Int(Rnd() * 10)
 
                     'generate a random index which will determine the starting position of the randomly generated word
                     index = rand
-                    random_index_index = index.Next(0, 10 - word.Length)
+                    startIndex = index.Next(0, 10 - word.Length)
 
                     'For each BUTTON in FLOWLAYOUTPANEL1 do...()
                     For Each card As Button In FlowLayoutPanel1.Controls
@@ -272,10 +271,10 @@ NEXTATW:
                         If TypeOf (card) Is Button Then
 
                             'for each index between 0 - the number of characters in the inputted string do...
-                            For yAxis_index_index = random_index_index To random_index_index + word.Length
+                            For position = startIndex To startIndex + word.Length
 
                                 'if the button's text is not ""                                
-                                If card.Name = "x" & get_random_vertical & "_y" & yAxis_index_index And card.Text <> "" Then
+                                If card.Name = "x" & rowOrColumn & "_y" & position And card.Text <> "" Then
                                     GoTo NEXTATW
                                 End If
 
@@ -284,18 +283,18 @@ NEXTATW:
                         End If
                     Next
 
-                    randATW = 0
+                    letterIndex = 0
                     For Each card As Button In FlowLayoutPanel1.Controls
                         If TypeOf (card) Is Button Then
 
-                            For yAxis_index_index = random_index_index - word.Length To random_index_index + word.Length
+                            For position = startIndex - word.Length To startIndex + word.Length
                                 'for each empty button in the word's column, put a letter until all the letters have been put in
-                                If card.Name = "x" & get_random_vertical & "_y" & yAxis_index_index And card.Text = "" Then
-                                    If randATW < word.Length Then
+                                If card.Name = "x" & rowOrColumn & "_y" & position And card.Text = "" Then
+                                    If letterIndex < word.Length Then
                                         ' Here the letters follow the panel's control order down
                                         ' the column.
-                                        card.Text = word.Substring(randATW, 1)
-                                        randATW += 1
+                                        card.Text = word.Substring(letterIndex, 1)
+                                        letterIndex += 1
 
                                     End If
                                 End If
@@ -346,7 +345,7 @@ NEXTATW:
 
 
     'when a button on the board is pressed
-    Function wordCheck(ByVal buttonID As Button)
+    Function wordCheck(ByVal clickedButton As Button)
         Dim x As Button
         Dim wordFormated As String
 
@@ -356,9 +355,9 @@ NEXTATW:
 
             ' DarkGreen border marks a selected cell; Gray marks cells of a found word, which no
             ' longer count as selected.
-            If buttonID.FlatAppearance.BorderColor <> Color.DarkGreen Then
+            If clickedButton.FlatAppearance.BorderColor <> Color.DarkGreen Then
 
-                buttonID.FlatAppearance.BorderColor = Color.DarkGreen
+                clickedButton.FlatAppearance.BorderColor = Color.DarkGreen
 
 CHECK_WORD:
 
@@ -468,7 +467,7 @@ CHECK_WORD:
 
                 ' Clicking a selected cell deselects it, then the selected text is checked again
                 ' without it.
-                buttonID.FlatAppearance.BorderColor = Color.White
+                clickedButton.FlatAppearance.BorderColor = Color.White
 
                 GoTo CHECK_WORD
 
