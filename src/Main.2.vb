@@ -36,7 +36,6 @@ Partial Public Class Main
     Private Sub START_Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles START_Button1.Click
         'declare variables
         Dim target As String
-        Dim words As String
         Dim pickedLine As Integer
         Dim totalLines As Integer
         Dim linesRead As Integer
@@ -47,7 +46,6 @@ Partial Public Class Main
         Dim direction As Integer
         Dim rand As System.Random
         Dim rowOrColumn As Integer
-        Dim index As System.Random
         Dim startIndex As Integer
         Dim position As Integer
         'validate category selection
@@ -65,7 +63,6 @@ Partial Public Class Main
             'initialising and setting values
             SCORE_Label1.Text = "ዉጤት" + Environment.NewLine + "0/10"
             START_Button1.Text = "እንደገና ጀምር"
-            words = "~/data/ethioalpha.txt"
 
             'load contents of target file into variable target according to category selection
             If category_ComboBox1.Text = "የሰዉነት አካላት" Then
@@ -99,9 +96,7 @@ Partial Public Class Main
             'initialise variables to be used
             totalLines = 0
             linesRead = 0
-            Dim strbuild As New Text.StringBuilder
-            strbuild.Append(target)
-            Dim reader As New System.IO.StringReader(strbuild.ToString)
+            Dim reader As New System.IO.StringReader(target)
             'count the number of lines in target file
             While reader.ReadLine() IsNot Nothing
                 totalLines += 1
@@ -131,7 +126,7 @@ REDO:
                     ' ReadLine returns the line with zero-based index pickedLine, e.g. 3 returns
                     ' the fourth line. A draw of 0 never matches, so the first line is never
                     ' chosen.
-                    reader = New System.IO.StringReader(strbuild.ToString)
+                    reader = New System.IO.StringReader(target)
                     While reader.ReadLine() IsNot Nothing
                         linesRead += 1
                         If linesRead = pickedLine Then
@@ -150,15 +145,8 @@ REDO:
             'cleanup (removes items from checkedbox listbox from any previous checks
             CheckedListBox1.Items.Clear()
 
-            'initialise variables
-            Dim iIndex As Integer
-            iIndex = 0
-            Dim btn As CheckBox
-
             'add each value to a listbox
             For Each word As String In array
-
-                btn = New CheckBox
 
                 If expert_CheckBox2.Checked = True Then
 
@@ -169,13 +157,10 @@ REDO:
 
                 Else
 
-                    btn.Text = word
                     CheckedListBox1.Items.Add(word)
 
 
                 End If
-
-                iIndex += 1
 
             Next
 
@@ -207,10 +192,9 @@ NEXTATW:
                     rowOrColumn = Int(Rnd() * 9)
 
                     'generate a random index which will determine the starting position of the randomly generated word
-                    index = rand
                     ' Start column 0 to 9 minus the length, e.g. a 4-letter word starts at 0 to 5.
                     ' A word longer than 10 characters makes Next throw.
-                    startIndex = index.Next(0, 10 - word.Length)
+                    startIndex = rand.Next(0, 10 - word.Length)
 
                     'For each BUTTON in FLOWLAYOUTPANEL1 do...()
                     For Each card As Button In FlowLayoutPanel1.Controls
@@ -262,8 +246,7 @@ NEXTATW:
                     rowOrColumn = Int(Rnd() * 10)
 
                     'generate a random index which will determine the starting position of the randomly generated word
-                    index = rand
-                    startIndex = index.Next(0, 10 - word.Length)
+                    startIndex = rand.Next(0, 10 - word.Length)
 
                     'For each BUTTON in FLOWLAYOUTPANEL1 do...()
                     For Each card As Button In FlowLayoutPanel1.Controls
@@ -311,15 +294,8 @@ NEXTATW:
             'number of fillers approximately = 70, that can be rounded up to 80-90ish..
             'these are letters that do not contain ANY of the main words
 
-            strbuild.Clear()
-            strbuild.Append(My.Resources.ethioalpha)                            'load fillers
-            reader = New System.IO.StringReader(strbuild.ToString)              'get fillers
-            Dim STR = reader.ReadToEnd                                          'convert string into a variable named STR which is of type string
             ' Each CRLF-separated line of the filler resource is one candidate letter.
-            Dim rand_filler() As String = Split(STR, vbCrLf)                    'split the variable STR and put each row in rand_filler row
-
-
-            reader.Close()                                                      'stop reading the info in target file
+            Dim rand_filler() As String = Split(My.Resources.ethioalpha, vbCrLf)    'load the fillers and put each row in rand_filler
 
             'little tweak (important to be on this part['after' the algorithm] because if it is before that, then the algorithm behaves differently due to the fact the the LETTERS are 
             'already filled in, so instead of looking for ""(no letters) it will be looking for an occupied button
@@ -374,9 +350,9 @@ CHECK_WORD:
 
                             ' Assumes exactly ten words in array and in the list.
                             For index As Integer = 0 To 9
-                                If wordFormated = array(index).ToString Then
+                                If wordFormated = array(index) Then
                                     ' Rewrites the item so expert-mode blanks show the found word.
-                                    CheckedListBox1.Items(index) = array(index).ToString
+                                    CheckedListBox1.Items(index) = array(index)
                                     CheckedListBox1.SetItemChecked(index, True)
 
                                     For Each x2 As Button In FlowLayoutPanel1.Controls
