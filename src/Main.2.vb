@@ -91,8 +91,8 @@ Partial Public Class Main
                 End If
             Next
             'empty out the list from any previous values
-            array.Clear()
-            array3.Clear()
+            chosen_words.Clear()
+            picked_lines.Clear()
             'initialise variables to be used
             totalLines = 0
             linesRead = 0
@@ -103,7 +103,7 @@ Partial Public Class Main
             End While
 REDO:
             'keep picking words 1 at a time until the list is 10
-            Do While array.Count < 10
+            Do While chosen_words.Count < 10
                 linesRead = 0
                 Randomize()
                 'pick a random line from target number between 0 and totalLines
@@ -111,14 +111,14 @@ REDO:
 
                 'check if the random line has already been picked
                 alreadyPicked = 0
-                For Each item As Integer In array3
+                For Each item As Integer In picked_lines
                     If item = pickedLine Then
                         alreadyPicked = 1
                     End If
                 Next
 
                 'prevent the same line from being picked again by adding it to a list
-                array3.Add(pickedLine)
+                picked_lines.Add(pickedLine)
 
                 'if it has not been picked yet, add the line to the list
                 If alreadyPicked = 0 Then
@@ -131,7 +131,7 @@ REDO:
                         linesRead += 1
                         If linesRead = pickedLine Then
                             'get the line whose number is pickedLine and add it to the list
-                            array.Add(reader.ReadLine)
+                            chosen_words.Add(reader.ReadLine)
                             ' Jumps back to the loop test so drawing continues until ten words are
                             ' held.
                             GoTo REDO
@@ -146,7 +146,7 @@ REDO:
             CheckedListBox1.Items.Clear()
 
             'add each value to a listbox
-            For Each word As String In array
+            For Each word As String In chosen_words
 
                 If expert_CheckBox2.Checked = True Then
 
@@ -166,9 +166,9 @@ REDO:
 
 
 
-            'For each value in array do...
+            'For each value in chosen_words do...
 
-            For Each word As String In array
+            For Each word As String In chosen_words
 
 NEXTATW:
                 'inizialise a random number generator
@@ -348,11 +348,11 @@ CHECK_WORD:
                             wordFormated = wordFormated & x.Text
 
 
-                            ' Assumes exactly ten words in array and in the list.
+                            ' Assumes exactly ten words in chosen_words and in the list.
                             For index As Integer = 0 To 9
-                                If wordFormated = array(index) Then
+                                If wordFormated = chosen_words(index) Then
                                     ' Rewrites the item so expert-mode blanks show the found word.
-                                    CheckedListBox1.Items(index) = array(index)
+                                    CheckedListBox1.Items(index) = chosen_words(index)
                                     CheckedListBox1.SetItemChecked(index, True)
 
                                     For Each x2 As Button In FlowLayoutPanel1.Controls

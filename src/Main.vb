@@ -31,10 +31,10 @@ Partial Public Class Main
 
     ''' <summary>
     ''' These lists are created with each form instance, so they start empty rather than Nothing.
-    ''' array and array3 are Public and can be changed from outside the form.
+    ''' chosen_words and picked_lines are Public and can be changed from outside the form.
     ''' </summary>
-    Public array As New List(Of String)
-    Public array3 As New List(Of Integer)
+    Public chosen_words As New List(Of String)
+    Public picked_lines As New List(Of Integer)
     ''' <summary>
     ''' A class-level Dim is Private, so expert_values can only be reached from inside Main.
     ''' </summary>

@@ -26,7 +26,7 @@ Public Class FindTests
     <Fact>
     Public Sub ExpertShowsAFoundWordInPlaceOfItsBlank()
         Using form = Deal("ምግብና መጠጦች", expert:=True)
-            Dim word = form.array(5)
+            Dim word = form.chosen_words(5)
             ClickAll(Find(form, word))
             Assert.Equal(word, form.CheckedListBox1.Items(5))
             Assert.Equal("______", form.CheckedListBox1.Items(4))
@@ -38,7 +38,7 @@ Public Class FindTests
     <Fact>
     Public Sub FindingAllTenCongratulatesAndColoursTheBoard()
         Using form = Deal("የቀን መቁጠሪያ")
-            Dim words = form.array.ToList()
+            Dim words = form.chosen_words.ToList()
             For Each word In words.Take(9)
                 ClickAll(Find(form, word))
             Next

@@ -49,7 +49,7 @@ Public Class StartTests
     <Fact>
     Public Sub StartAgainAsksFirstAndCancelKeepsTheGame()
         Using form = Deal("ምግብና መጠጦች")
-            ClickAll(Find(form, form.array(0)))
+            ClickAll(Find(form, form.chosen_words(0)))
             Dim score = form.SCORE_Label1.Text
             Dim board = Letters(form)
             Dim words = form.CheckedListBox1.Items.Cast(Of String).ToList()
